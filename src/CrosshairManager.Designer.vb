@@ -87,6 +87,8 @@ Partial Class CrosshairManager
         '
         Me.ViewmdlFov.Enabled = False
         Me.ViewmdlFov.Location = New System.Drawing.Point(23, 92)
+        Me.ViewmdlFov.Maximum = New Decimal(New Integer() {120, 0, 0, 0})
+        Me.ViewmdlFov.Minimum = New Decimal(New Integer() {54, 0, 0, 0})
         Me.ViewmdlFov.Name = "ViewmdlFov"
         Me.ViewmdlFov.Size = New System.Drawing.Size(50, 20)
         Me.ViewmdlFov.TabIndex = 2

@@ -119,8 +119,8 @@ Public Class CrosshairManager
                 ViewmdlFov.Visible = False
             End If
 
-            ' NumericUpDown.Value throws if the value is outside Minimum..Maximum. No range is set
-            ' here, so that is the default 0 to 100.
+            ' NumericUpDown.Value throws if the value is outside Minimum..Maximum, which the
+            ' designer sets to 54 to 120, the range Create Crosshair and Options allow.
             ViewmdlFov.Value = INI.WertLesen(slot, "ViewmdlFov", "", 1024)
 
             If slot = 1 Then

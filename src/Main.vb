@@ -82,6 +82,7 @@ Public Class Main
             ' run against the folder just deleted.
             Exit Sub
         End If
+        TFDirectory_Exist()
         ' A stored "1" restores the compact layout. ToggleMinMode_On writes "1" again, which
         ' leaves the value unchanged.
         If INI.WertLesen("Options", "MinMode", "", 1024) = 1 Then
