@@ -218,16 +218,6 @@ Partial Class Options
         Me.LB_ViewmdlFov.TabIndex = 0
         Me.LB_ViewmdlFov.Text = "Default Viewmodel_Fov" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "for standart crosshairs"
         '
-        'ViewmdlFov_Size
-        '
-        Me.ViewmdlFov_Size.Location = New System.Drawing.Point(284, 19)
-        Me.ViewmdlFov_Size.Maximum = New Decimal(New Integer() {120, 0, 0, 0})
-        Me.ViewmdlFov_Size.Minimum = New Decimal(New Integer() {54, 0, 0, 0})
-        Me.ViewmdlFov_Size.Name = "ViewmdlFov_Size"
-        Me.ViewmdlFov_Size.Size = New System.Drawing.Size(50, 20)
-        Me.ViewmdlFov_Size.TabIndex = 1
-        Me.ViewmdlFov_Size.Value = New Decimal(New Integer() {54, 0, 0, 0})
-        '
         'ViewmdlFov_Scale
         '
         Me.ViewmdlFov_Scale.Location = New System.Drawing.Point(128, 19)
@@ -238,6 +228,16 @@ Partial Class Options
         Me.ViewmdlFov_Scale.TabIndex = 0
         Me.ViewmdlFov_Scale.TickFrequency = 8
         Me.ViewmdlFov_Scale.Value = 54
+        '
+        'ViewmdlFov_Size
+        '
+        Me.ViewmdlFov_Size.Location = New System.Drawing.Point(284, 19)
+        Me.ViewmdlFov_Size.Maximum = New Decimal(New Integer() {120, 0, 0, 0})
+        Me.ViewmdlFov_Size.Minimum = New Decimal(New Integer() {54, 0, 0, 0})
+        Me.ViewmdlFov_Size.Name = "ViewmdlFov_Size"
+        Me.ViewmdlFov_Size.Size = New System.Drawing.Size(50, 20)
+        Me.ViewmdlFov_Size.TabIndex = 1
+        Me.ViewmdlFov_Size.Value = New Decimal(New Integer() {54, 0, 0, 0})
         '
         'Options
         '
