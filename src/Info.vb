@@ -18,7 +18,7 @@ Public Class Info
     'With that we open the beta tester's channel
     Private Sub LL_Evaldas256_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LL_Evaldas256.LinkClicked
 
-        System.Diagnostics.Process.Start("http://www.youtube.com/betatester")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.youtube.com/betatester")
 
     End Sub
 End Class

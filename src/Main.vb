@@ -317,7 +317,7 @@ Public Class Main
                "About and write me an E-Mail.", MsgBoxStyle.Information, "Support")
     End Sub
     Private Sub CheckUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUpdatesToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://updates.example/xhair")
+        System.Diagnostics.Process.Start("xdg-open", "http://updates.example/xhair")
     End Sub
     Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
         Info.Show()

@@ -45,15 +45,27 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
-    Sub InfoShowsTheVersionAndSelectsTheAddress()
+    Sub CheckUpdatesAndInfoHandTheirAddressesToTheOpener()
         Settings()
+        Dim Opener As String = Path.Combine(Path.GetTempPath(), "xhair-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Opener)
+        File.WriteAllText(Path.Combine(Opener, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Opener & "/opened""" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(Opener, "xdg-open") & """").WaitForExit()
+        Dim Search As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Opener & ":" & Search)
+        Dim Opened As String = Path.Combine(Opener, "opened")
         Run(Sub()
                 Forms.Main.Show()
+                Forms.Main.CheckUpdatesToolStripMenuItem.PerformClick()
                 Forms.Main.InfoToolStripMenuItem.PerformClick()
                 Dim Window As Info = Forms.Info
                 Assert.Equal("Version " & Version, Window.Version.Text)
                 Raise(Window.EMail, "Click")
                 Assert.Equal(Window.EMail.Text.Length, Window.EMail.SelectionLength)
+                Window.LL_Evaldas256.GetType().GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Window.LL_Evaldas256, {New LinkLabelLinkClickedEventArgs(Window.LL_Evaldas256.Links(0))})
+                WaitFor(Function() File.Exists(Opened) AndAlso File.ReadAllLines(Opened).Length = 2)
             End Sub)
+        Environment.SetEnvironmentVariable("PATH", Search)
+        Assert.Equal({"http://updates.example/xhair", "http://www.youtube.com/betatester"}, File.ReadAllLines(Opened).OrderBy(Function(Line) Line))
     End Sub
 End Class
