@@ -19,8 +19,7 @@ Public Class CrosshairTests
             End Sub, "OK")
         Assert.Contains("saved successfully", Messages.Single())
         Assert.Equal("2", Ini.WertLesen("Info", "max", "", 1024))
-        Assert.Equal({"Circle", "0", "90", "crosshair5", "40", "255", "255", "255"},
-                     {"Name", "ShowVmdl", "ViewmdlFov", "File", "Size", "R", "G", "B"}.Select(Function(Key) Ini.WertLesen("2", Key, "", 1024)))
+        Assert.Equal({"Circle", "0", "90", "crosshair5", "40", "255", "255", "255"}, CrosshairValues(Ini, "2"))
     End Sub
 
     <Fact>
@@ -44,16 +43,13 @@ Public Class CrosshairTests
         Dim Ini As INIDatei = Settings()
         AddCrosshair(Ini, "First")
         Dim Xhair As New INIDatei With {.Pfad = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xhair")}
-        For Each Pair In {({"Name", "Imported"}), ({"ShowVmdl", "1"}), ({"ViewmdlFov", "75"}), ({"File", "crosshair2"}), ({"Size", "16"}), ({"R", "1"}), ({"G", "2"}), ({"B", "3"})}
-            Xhair.WertSchreiben("Crosshair", Pair(0), Pair(1))
-        Next
+        WriteCrosshair(Xhair, "Crosshair", "Imported", "1", "75", "crosshair2", "16", "1", "2", "3")
         Run(Sub()
                 Forms.Main.Show()
                 Forms.Main.ImportCrosshairToolStripMenuItem.PerformClick()
             End Sub, Xhair.Pfad, "OK")
         Assert.Equal("2", Ini.WertLesen("Info", "max", "", 1024))
-        Assert.Equal({"Imported", "1", "75", "crosshair2", "16", "1", "2", "3"},
-                     {"Name", "ShowVmdl", "ViewmdlFov", "File", "Size", "R", "G", "B"}.Select(Function(Key) Ini.WertLesen("2", Key, "", 1024)))
+        Assert.Equal({"Imported", "1", "75", "crosshair2", "16", "1", "2", "3"}, CrosshairValues(Ini, "2"))
     End Sub
 
     <Fact>
@@ -73,8 +69,7 @@ Public Class CrosshairTests
                 Exporter.Export.PerformClick()
             End Sub, Target, "OK")
         Dim Xhair As New INIDatei With {.Pfad = Target}
-        Assert.Equal({"Second", "1", "110", "crosshair6", "40", "200", "100", "50"},
-                     {"Name", "ShowVmdl", "ViewmdlFov", "File", "Size", "R", "G", "B"}.Select(Function(Key) Xhair.WertLesen("Crosshair", Key, "", 1024)))
+        Assert.Equal({"Second", "1", "110", "crosshair6", "40", "200", "100", "50"}, CrosshairValues(Xhair, "Crosshair"))
     End Sub
 
     <Fact>

@@ -129,13 +129,26 @@ Module Gui
 
     Public ReadOnly Classes As String() = {"Scout", "Soldier", "Pyro", "Demoman", "Heavy", "Engineer", "Medic", "Sniper", "Spy"}
 
-    ''' <summary>Adds a crosshair as section max + 1 with its eight keys.</summary>
+    ''' <summary>The eight keys of a crosshair section, in the order the program writes them.</summary>
+    Public ReadOnly CrosshairKeys As String() = {"Name", "ShowVmdl", "ViewmdlFov", "File", "Size", "R", "G", "B"}
+
+    ''' <summary>Writes the eight values of a crosshair section, in the order of CrosshairKeys.</summary>
+    Sub WriteCrosshair(Ini As INIDatei, Section As String, ParamArray Values() As String)
+        For Key = 0 To 7
+            Ini.WertSchreiben(Section, CrosshairKeys(Key), Values(Key))
+        Next
+    End Sub
+
+    ''' <summary>The eight values of a crosshair section, in the order of CrosshairKeys.</summary>
+    Function CrosshairValues(Ini As INIDatei, Section As String) As String()
+        Return CrosshairKeys.Select(Function(Key) Ini.WertLesen(Section, Key, "", 1024)).ToArray()
+    End Function
+
+    ''' <summary>Adds a crosshair as section max + 1.</summary>
     Sub AddCrosshair(Ini As INIDatei, Name As String, Optional File As String = "crosshair3", Optional Size As Integer = 32, Optional R As Integer = 10, Optional G As Integer = 20, Optional B As Integer = 30, Optional Fov As Integer = 70)
         Dim Number As Integer = CInt(Ini.WertLesen("Info", "max", "0", 1024)) + 1
         Ini.WertSchreiben("Info", "max", Number)
-        For Each Pair In {({"Name", Name}), ({"ShowVmdl", "1"}), ({"ViewmdlFov", CStr(Fov)}), ({"File", File}), ({"Size", CStr(Size)}), ({"R", CStr(R)}), ({"G", CStr(G)}), ({"B", CStr(B)})}
-            Ini.WertSchreiben(Number, Pair(0), Pair(1))
-        Next
+        WriteCrosshair(Ini, Number, Name, "1", Fov, File, Size, R, G, B)
     End Sub
 
     ''' <summary>
