@@ -31,8 +31,12 @@ Public Class INIDatei
         If Zeile >= 0 Then
             Zeilen(Zeile) = Schlüssel & "=" & Wert
         Else
-            If SektionSuchen(Zeilen, Sektion) < 0 Then Zeilen.Add("[" & Sektion & "]")
-            Zeilen.Insert(SektionEnde(Zeilen, SektionSuchen(Zeilen, Sektion)), Schlüssel & "=" & Wert)
+            Dim Kopf As Integer = SektionSuchen(Zeilen, Sektion)
+            If Kopf < 0 Then
+                Zeilen.Add("[" & Sektion & "]")
+                Kopf = Zeilen.Count - 1
+            End If
+            Zeilen.Insert(SektionEnde(Zeilen, Kopf), Schlüssel & "=" & Wert)
         End If
         IO.File.WriteAllLines(Pfad, Zeilen)
     End Sub
