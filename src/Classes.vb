@@ -43,9 +43,9 @@ Public Class Classes
         ' Only one class branch can match, so the branches below reusing l1, l2, l3, v1 and v2 for
         ' other classes do not clash.
         If LB_Class.Text = "Scout" Then
-            l1 = INI.WertLesen("Classes", "Scout_Slot1", "", 1024)
-            l2 = INI.WertLesen("Classes", "Scout_Slot2", "", 1024)
-            l3 = INI.WertLesen("Classes", "Scout_Slot3", "", 1024)
+            l1 = Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024))
+            l2 = Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024))
+            l3 = Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024))
             ' Both branches give the same result. A stored index above max makes SelectedIndex
             ' throw ArgumentOutOfRangeException, so saved values must stay within 0 to max.
             If l1 = 0 Then
@@ -70,9 +70,9 @@ Public Class Classes
 
         ' Soldier:
         If LB_Class.Text = "Soldier" Then
-            v1 = INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)
-            v2 = INI.WertLesen("Classes", "Soldier_Slot2", "", 1024)
-            v3 = INI.WertLesen("Classes", "Soldier_Slot3", "", 1024)
+            v1 = Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024))
+            v2 = Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024))
+            v3 = Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024))
             If v1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
@@ -92,9 +92,9 @@ Public Class Classes
 
         ' Pyro:
         If LB_Class.Text = "Pyro" Then
-            a = INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)
-            b = INI.WertLesen("Classes", "Pyro_Slot2", "", 1024)
-            c = INI.WertLesen("Classes", "Pyro_Slot3", "", 1024)
+            a = Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024))
+            b = Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024))
+            c = Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024))
             If a = 0 Then
                 Slot1.SelectedIndex = 0
             Else
@@ -114,9 +114,9 @@ Public Class Classes
 
         ' Demoman:
         If LB_Class.Text = "Demoman" Then
-            d = INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)
-            e1 = INI.WertLesen("Classes", "Demoman_Slot2", "", 1024)
-            e2 = INI.WertLesen("Classes", "Demoman_Slot3", "", 1024)
+            d = Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024))
+            e1 = Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024))
+            e2 = Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024))
             If d = 0 Then
                 Slot1.SelectedIndex = 0
             Else
@@ -136,9 +136,9 @@ Public Class Classes
 
         ' Heavy:
         If LB_Class.Text = "Heavy" Then
-            g = INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)
-            h = INI.WertLesen("Classes", "Heavy_Slot2", "", 1024)
-            o = INI.WertLesen("Classes", "Heavy_Slot3", "", 1024)
+            g = Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024))
+            h = Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024))
+            o = Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024))
             If g = 0 Then
                 Slot1.SelectedIndex = 0
             Else
@@ -158,9 +158,9 @@ Public Class Classes
 
         ' Engineer:
         If LB_Class.Text = "Engineer" Then
-            n = INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)
-            m = INI.WertLesen("Classes", "Engineer_Slot2", "", 1024)
-            q = INI.WertLesen("Classes", "Engineer_Slot3", "", 1024)
+            n = Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024))
+            m = Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024))
+            q = Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024))
             If n = 0 Then
                 Slot1.SelectedIndex = 0
             Else
@@ -180,9 +180,9 @@ Public Class Classes
 
         ' Medic:
         If LB_Class.Text = "Medic" Then
-            successful = INI.WertLesen("Classes", "Medic_Slot1", "", 1024)
-            s = INI.WertLesen("Classes", "Medic_Slot2", "", 1024)
-            w = INI.WertLesen("Classes", "Medic_Slot3", "", 1024)
+            successful = Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024))
+            s = Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024))
+            w = Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024))
             If successful = 0 Then
                 Slot1.SelectedIndex = 0
             Else
@@ -202,9 +202,9 @@ Public Class Classes
 
         ' Sniper:
         If LB_Class.Text = "Sniper" Then
-            y = INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)
-            l1 = INI.WertLesen("Classes", "Sniper_Slot2", "", 1024)
-            l2 = INI.WertLesen("Classes", "Sniper_Slot3", "", 1024)
+            y = Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024))
+            l1 = Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024))
+            l2 = Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024))
             If y = 0 Then
                 Slot1.SelectedIndex = 0
             Else
@@ -224,9 +224,9 @@ Public Class Classes
 
         ' Spy:
         If LB_Class.Text = "Spy" Then
-            l3 = INI.WertLesen("Classes", "Spy_Slot1", "", 1024)
-            v1 = INI.WertLesen("Classes", "Spy_Slot2", "", 1024)
-            v2 = INI.WertLesen("Classes", "Spy_Slot3", "", 1024)
+            l3 = Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024))
+            v1 = Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024))
+            v2 = Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024))
             If l3 = 0 Then
                 Slot1.SelectedIndex = 0
             Else

@@ -186,165 +186,165 @@ Public Class CrosshairManager
         ' Each class slot goes through the same rule. A reference to the deleted slot becomes 0,
         ' and a reference above it drops by one so it still names the same preset. Deleting slot 2
         ' of 4 maps 1→1, 2→0, 3→2, 4→3. A 0 entry stays 0 because delslot is at least 1.
-        If INI.WertLesen("Classes", "Scout_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Scout_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Scout_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Scout_Slot1", INI.WertLesen("Classes", "Scout_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Scout_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Scout_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Scout_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Scout_Slot2", INI.WertLesen("Classes", "Scout_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Scout_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Scout_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Scout_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Scout_Slot3", INI.WertLesen("Classes", "Scout_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Soldier_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Soldier_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Soldier_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Soldier_Slot1", INI.WertLesen("Classes", "Soldier_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Soldier_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Soldier_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Soldier_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Soldier_Slot2", INI.WertLesen("Classes", "Soldier_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Soldier_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Soldier_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Soldier_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Soldier_Slot3", INI.WertLesen("Classes", "Soldier_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Pyro_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Pyro_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Pyro_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Pyro_Slot1", INI.WertLesen("Classes", "Pyro_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Pyro_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Pyro_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Pyro_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Pyro_Slot2", INI.WertLesen("Classes", "Pyro_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Pyro_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Pyro_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Pyro_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Pyro_Slot3", INI.WertLesen("Classes", "Pyro_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Demoman_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Demoman_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Demoman_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Demoman_Slot1", INI.WertLesen("Classes", "Demoman_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Demoman_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Demoman_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Demoman_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Demoman_Slot2", INI.WertLesen("Classes", "Demoman_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Demoman_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Demoman_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Demoman_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Demoman_Slot3", INI.WertLesen("Classes", "Demoman_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Heavy_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Heavy_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Heavy_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Heavy_Slot1", INI.WertLesen("Classes", "Heavy_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Heavy_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Heavy_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Heavy_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Heavy_Slot2", INI.WertLesen("Classes", "Heavy_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Heavy_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Heavy_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Heavy_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Heavy_Slot3", INI.WertLesen("Classes", "Heavy_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Engineer_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Engineer_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Engineer_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Engineer_Slot1", INI.WertLesen("Classes", "Engineer_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Engineer_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Engineer_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Engineer_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Engineer_Slot2", INI.WertLesen("Classes", "Engineer_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Engineer_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Engineer_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Engineer_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Engineer_Slot3", INI.WertLesen("Classes", "Engineer_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Medic_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Medic_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Medic_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Medic_Slot1", INI.WertLesen("Classes", "Medic_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Medic_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Medic_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Medic_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Medic_Slot2", INI.WertLesen("Classes", "Medic_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Medic_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Medic_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Medic_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Medic_Slot3", INI.WertLesen("Classes", "Medic_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Sniper_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Sniper_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Sniper_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Sniper_Slot1", INI.WertLesen("Classes", "Sniper_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Sniper_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Sniper_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Sniper_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Sniper_Slot2", INI.WertLesen("Classes", "Sniper_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Sniper_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Sniper_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Sniper_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Sniper_Slot3", INI.WertLesen("Classes", "Sniper_Slot3", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Spy_Slot1", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Spy_Slot1", "0")
-        ElseIf INI.WertLesen("Classes", "Spy_Slot1", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Spy_Slot1", INI.WertLesen("Classes", "Spy_Slot1", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Spy_Slot2", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Spy_Slot2", "0")
-        ElseIf INI.WertLesen("Classes", "Spy_Slot2", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Spy_Slot2", INI.WertLesen("Classes", "Spy_Slot2", "", 1024) - 1)
         End If
 
-        If INI.WertLesen("Classes", "Spy_Slot3", "", 1024) = delslot Then
+        If Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024)) = delslot Then
             INI.WertSchreiben("Classes", "Spy_Slot3", "0")
-        ElseIf INI.WertLesen("Classes", "Spy_Slot3", "", 1024) > delslot Then
+        ElseIf Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024)) > delslot Then
             INI.WertSchreiben("Classes", "Spy_Slot3", INI.WertLesen("Classes", "Spy_Slot3", "", 1024) - 1)
         End If
 

@@ -85,18 +85,18 @@ Public Class Export
         scout = New StreamWriter(TFPath & "\cfg\scout.cfg") 'Scout writing
         scout.WriteLine(NOTE & vbNewLine)
         ' "0" means the slot uses the default crosshair. Only when all three slots are "0" does
-        ' the file get the plain default block and binds, with no aliases. A missing key reads as
-        ' "", which is not "0", so it takes the Else path.
-        If INI.WertLesen("Classes", "Scout_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Scout_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Scout_Slot3", "", 1024) = "0" Then
+        ' the file get the plain default block and binds, with no aliases. Val reads a missing or
+        ' empty key as 0 too.
+        If Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024)) = 0 Then
             scout.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
             ' A default slot still goes through the alias so the wheel and q rebinding from MW1
             ' stays in effect; only the crosshair comes from default_crosshair.cfg.
-            If INI.WertLesen("Classes", "Scout_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024)) = 0 Then
                 scout.WriteLine("alias scattergun ""slot1;exec default_crosshair;MW1""")
             Else
-                ' Implicit string-to-Integer conversion. A non-numeric or empty value throws
-                ' InvalidCastException here, which ends Load as described above.
+                ' Implicit string-to-Integer conversion of a value that Val read as a number other
+                ' than 0.
                 xf_s1 = INI.WertLesen("Classes", "Scout_Slot1", "", 1024)
                 scout.WriteLine()
                 ' Inside each weapon alias the order is fixed: switch slot, apply the seven
@@ -106,14 +106,14 @@ Public Class Export
                 scout.WriteLine("alias scattergun ""slot1;cl_crosshair_file " & INI.WertLesen(xf_s1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_s1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_s1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_s1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_s1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_s1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_s1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Scout_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024)) = 0 Then
                 scout.WriteLine("alias pistole ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_s2 = INI.WertLesen("Classes", "Scout_Slot2", "", 1024)
                 scout.WriteLine("alias pistole ""slot2;cl_crosshair_file " & INI.WertLesen(xf_s2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_s2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_s2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_s2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_s2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_s2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_s2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Scout_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024)) = 0 Then
                 scout.WriteLine("alias bat ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_s3 = INI.WertLesen("Classes", "Scout_Slot3", "", 1024)
@@ -151,24 +151,24 @@ Public Class Export
         soldier.WriteLine(NOTE & vbNewLine)
         ' Same layout as the Scout file. Only the file name, INI keys and alias names differ; the
         ' Q1, Q2 and MW1–MW3 aliases are redefined each time a class file is executed.
-        If INI.WertLesen("Classes", "Soldier_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Soldier_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Soldier_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024)) = 0 Then
             soldier.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Soldier_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)) = 0 Then
                 soldier.WriteLine("alias rocketlauncher ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_so1 = INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)
                 soldier.WriteLine("alias rocketlauncher ""slot1;cl_crosshair_file " & INI.WertLesen(xf_so1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_so1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_so1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_so1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_so1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_so1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_so1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Soldier_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024)) = 0 Then
                 soldier.WriteLine("alias shotgun ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_so2 = INI.WertLesen("Classes", "Soldier_Slot2", "", 1024)
                 soldier.WriteLine("alias shotgun ""slot2;cl_crosshair_file " & INI.WertLesen(xf_so2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_so2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_so2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_so2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_so2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_so2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_so2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Soldier_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024)) = 0 Then
                 soldier.WriteLine("alias shovel ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_so3 = INI.WertLesen("Classes", "Soldier_Slot3", "", 1024)
@@ -197,24 +197,24 @@ Public Class Export
         Dim xf_p1, xf_p2, xf_p3 As Integer 'Pyro
         pyro = New StreamWriter(TFPath & "\cfg\pyro.cfg") 'Pyro writing
         pyro.WriteLine(NOTE & vbNewLine)
-        If INI.WertLesen("Classes", "Pyro_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Pyro_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Pyro_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024)) = 0 Then
             pyro.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Pyro_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)) = 0 Then
                 pyro.WriteLine("alias flamethower ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_p1 = INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)
                 pyro.WriteLine("alias flamethower ""slot1;cl_crosshair_file " & INI.WertLesen(xf_p1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_p1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_p1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_p1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_p1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_p1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_p1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Pyro_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024)) = 0 Then
                 pyro.WriteLine("alias shotgun ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_p2 = INI.WertLesen("Classes", "Pyro_Slot2", "", 1024)
                 pyro.WriteLine("alias shotgun ""slot2;cl_crosshair_file " & INI.WertLesen(xf_p2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_p2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_p2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_p2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_p2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_p2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_p2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Pyro_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024)) = 0 Then
                 pyro.WriteLine("alias axe ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_p3 = INI.WertLesen("Classes", "Pyro_Slot3", "", 1024)
@@ -242,24 +242,24 @@ Public Class Export
         Dim xf_d1, xf_d2, xf_d3 As Integer '[dm]
         demoman = New StreamWriter(TFPath & "\cfg\demoman.cfg") 'Demoman writing
         demoman.WriteLine(NOTE & vbNewLine)
-        If INI.WertLesen("Classes", "Demoman_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Demoman_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Demoman_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024)) = 0 Then
             demoman.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Demoman_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)) = 0 Then
                 demoman.WriteLine("alias nadelauncher ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_d1 = INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)
                 demoman.WriteLine("alias nadelauncher ""slot1;cl_crosshair_file " & INI.WertLesen(xf_d1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_d1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_d1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_d1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_d1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_d1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_d1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Demoman_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024)) = 0 Then
                 demoman.WriteLine("alias stickylauncher ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_d2 = INI.WertLesen("Classes", "Demoman_Slot2", "", 1024)
                 demoman.WriteLine("alias stickylauncher ""slot2;cl_crosshair_file " & INI.WertLesen(xf_d2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_d2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_d2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_d2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_d2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_d2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_d2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Demoman_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024)) = 0 Then
                 demoman.WriteLine("alias bottle ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_d3 = INI.WertLesen("Classes", "Demoman_Slot3", "", 1024)
@@ -287,24 +287,24 @@ Public Class Export
         Dim xf_h1, xf_h2, xf_h3 As Integer 'Heavy
         heavy = New StreamWriter(TFPath & "\cfg\heavyweapons.cfg") 'Heavy writing
         heavy.WriteLine(NOTE & vbNewLine)
-        If INI.WertLesen("Classes", "Heavy_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Heavy_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Heavy_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024)) = 0 Then
             heavy.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Heavy_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)) = 0 Then
                 heavy.WriteLine("alias minigun ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_h1 = INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)
                 heavy.WriteLine("alias minigun ""slot1;cl_crosshair_file " & INI.WertLesen(xf_h1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_h1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_h1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_h1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_h1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_h1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_h1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Heavy_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024)) = 0 Then
                 heavy.WriteLine("alias shotgun ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_h2 = INI.WertLesen("Classes", "Heavy_Slot2", "", 1024)
                 heavy.WriteLine("alias shotgun ""slot2;cl_crosshair_file " & INI.WertLesen(xf_h2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_h2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_h2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_h2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_h2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_h2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_h2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Heavy_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024)) = 0 Then
                 heavy.WriteLine("alias fists ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_h3 = INI.WertLesen("Classes", "Heavy_Slot3", "", 1024)
@@ -333,24 +333,24 @@ Public Class Export
         Dim xf_e1, xf_e2, xf_e3 As Integer 'Engineer
         engineer = New StreamWriter(TFPath & "\cfg\engineer.cfg") 'Engineer writing
         engineer.WriteLine(NOTE & vbNewLine)
-        If INI.WertLesen("Classes", "Engineer_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Engineer_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Engineer_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024)) = 0 Then
             engineer.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Engineer_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)) = 0 Then
                 engineer.WriteLine("alias shotgun ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_e1 = INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)
                 engineer.WriteLine("alias shotgun ""slot1;cl_crosshair_file " & INI.WertLesen(xf_e1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_e1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_e1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_e1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_e1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_e1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_e1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Engineer_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024)) = 0 Then
                 engineer.WriteLine("alias pistole ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_e2 = INI.WertLesen("Classes", "Engineer_Slot2", "", 1024)
                 engineer.WriteLine("alias pistole ""slot2;cl_crosshair_file " & INI.WertLesen(xf_e2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_e2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_e2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_e2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_e2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_e2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_e2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Engineer_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024)) = 0 Then
                 engineer.WriteLine("alias wrench ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_e3 = INI.WertLesen("Classes", "Engineer_Slot3", "", 1024)
@@ -388,24 +388,24 @@ Public Class Export
         Dim xf_m1, xf_m2, xf_m3 As Integer 'Medic
         medic = New StreamWriter(TFPath & "\cfg\medic.cfg") 'Medic writing
         medic.WriteLine(NOTE & vbNewLine)
-        If INI.WertLesen("Classes", "Medic_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Medic_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Medic_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024)) = 0 Then
             medic.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Medic_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024)) = 0 Then
                 medic.WriteLine("alias syringegun ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_m1 = INI.WertLesen("Classes", "Medic_Slot1", "", 1024)
                 medic.WriteLine("alias syringegun ""slot1;cl_crosshair_file " & INI.WertLesen(xf_m1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_m1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_m1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_m1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_m1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_m1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_m1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Medic_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024)) = 0 Then
                 medic.WriteLine("alias medigun ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_m2 = INI.WertLesen("Classes", "Medic_Slot2", "", 1024)
                 medic.WriteLine("alias medigun ""slot2;cl_crosshair_file " & INI.WertLesen(xf_m2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_m2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_m2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_m2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_m2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_m2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_m2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Medic_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024)) = 0 Then
                 medic.WriteLine("alias bonesaw ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_m3 = INI.WertLesen("Classes", "Medic_Slot3", "", 1024)
@@ -432,24 +432,24 @@ Public Class Export
         Dim xf_sn1, xf_sn2, xf_sn3 As Integer 'Sniper
         sniper = New StreamWriter(TFPath & "\cfg\sniper.cfg") 'Sniper writing
         sniper.WriteLine(NOTE & vbNewLine)
-        If INI.WertLesen("Classes", "Sniper_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Sniper_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Sniper_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024)) = 0 Then
             sniper.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Sniper_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)) = 0 Then
                 sniper.WriteLine("alias sniperrifle ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_sn1 = INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)
                 sniper.WriteLine("alias sniperrifle ""slot1;cl_crosshair_file " & INI.WertLesen(xf_sn1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_sn1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_sn1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_sn1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_sn1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_sn1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_sn1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Sniper_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024)) = 0 Then
                 sniper.WriteLine("alias smg ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_sn2 = INI.WertLesen("Classes", "Sniper_Slot2", "", 1024)
                 sniper.WriteLine("alias smg ""slot2;cl_crosshair_file " & INI.WertLesen(xf_sn2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_sn2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_sn2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_sn2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_sn2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_sn2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_sn2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Sniper_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024)) = 0 Then
                 sniper.WriteLine("alias kukri ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_sn3 = INI.WertLesen("Classes", "Sniper_Slot3", "", 1024)
@@ -478,24 +478,24 @@ Public Class Export
         Dim xf_sp1, xf_sp2, xf_sp3 As Integer  'Spy
         spy = New StreamWriter(TFPath & "\cfg\spy.cfg") 'Spy writing
         spy.WriteLine(NOTE & vbNewLine)
-        If INI.WertLesen("Classes", "Spy_Slot1", "", 1024) = "0" And INI.WertLesen("Classes", "Spy_Slot2", "", 1024) = "0" And INI.WertLesen("Classes", "Spy_Slot3", "", 1024) = "0" Then
+        If Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024)) = 0 Then
             spy.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
         Else
-            If INI.WertLesen("Classes", "Spy_Slot1", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024)) = 0 Then
                 spy.WriteLine("alias revolver ""slot1;exec default_crosshair;MW1""")
             Else
                 xf_sp1 = INI.WertLesen("Classes", "Spy_Slot1", "", 1024)
                 spy.WriteLine("alias revolver ""slot1;cl_crosshair_file " & INI.WertLesen(xf_sp1, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_sp1, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_sp1, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_sp1, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_sp1, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_sp1, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_sp1, "ViewmdlFov", "", 1024) & ";MW1""")
 
             End If
-            If INI.WertLesen("Classes", "Spy_Slot2", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024)) = 0 Then
                 spy.WriteLine("alias sapper ""slot2;exec default_crosshair;MW2""")
             Else
                 xf_sp2 = INI.WertLesen("Classes", "Spy_Slot2", "", 1024)
                 spy.WriteLine("alias sapper ""slot2;cl_crosshair_file " & INI.WertLesen(xf_sp2, "File", "", 1024) & ";cl_crosshair_scale " & INI.WertLesen(xf_sp2, "Size", "", 1024) & ";cl_crosshair_red " & INI.WertLesen(xf_sp2, "R", "", 1024) & ";cl_crosshair_green " & INI.WertLesen(xf_sp2, "G", "", 1024) & ";cl_crosshair_blue " & INI.WertLesen(xf_sp2, "B", "", 1024) & ";r_drawviewmodel " & INI.WertLesen(xf_sp2, "ShowVmdl", "", 1024) & ";viewmodel_fov " & INI.WertLesen(xf_sp2, "ViewmdlFov", "", 1024) & ";MW2""")
 
             End If
-            If INI.WertLesen("Classes", "Spy_Slot3", "", 1024) = "0" Then
+            If Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024)) = 0 Then
                 spy.WriteLine("alias knife ""slot3;exec default_crosshair;MW3""")
             Else
                 xf_sp3 = INI.WertLesen("Classes", "Spy_Slot3", "", 1024)
@@ -517,7 +517,7 @@ Public Class Export
             spy.WriteLine("bind 1 revolver")
             spy.WriteLine("bind 2 sapper")
             spy.WriteLine("bind 3 knife")
-            spy.WriteLine("bind 4 slot4")
+            spy.WriteLine("bind 4 disguise")
             spy.WriteLine("bind 5 slot5")
             spy.WriteLine(vbNewLine & "revolver")
         End If

@@ -19,9 +19,9 @@ Public Class FindTFdirectory
     Private Sub Directory_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Directory.TextChanged
         Dim directoryChoosed As String = Directory.Text
         If My.Computer.FileSystem.DirectoryExists(directoryChoosed) = True Then
-            ' EndsWith here is case-sensitive, so only a path ending in lower-case \team fortress
-            ' 2\tf, with no trailing backslash, turns the light green and enables OK.
-            If directoryChoosed.EndsWith("\team fortress 2\tf") Then
+            ' A path ending in \team fortress 2\tf, in any case and with or without a trailing
+            ' backslash, turns the light green and enables OK.
+            If directoryChoosed.TrimEnd("\"c).EndsWith("\team fortress 2\tf", StringComparison.OrdinalIgnoreCase) Then
                 TFDir_True.Image = My.Resources.Button_Green
                 OK.Enabled = True
             Else

@@ -161,18 +161,22 @@ Public Class Main
         If BackupFolderBrowser.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim TFdir As String = INI.WertLesen("Settings", "tfdir", "", 1024)
             ' Heavy's file is heavyweapons.cfg, not heavy.cfg. Copies run in order without
-            ' overwrite. If a cfg is missing or a backup already exists, that copy fails and the
-            ' earlier files stay in place.
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\scout.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\scout.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\soldier.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\soldier.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\pyro.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\pyro.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\demoman.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\demoman.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\heavyweapons.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\heavyweapons.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\engineer.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\engineer.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\medic.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\medic.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\sniper.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\sniper.cfg")
-            My.Computer.FileSystem.CopyFile(TFdir & "\cfg\spy.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\spy.cfg")
-            MsgBox("Your backup has been saved at:" & vbNewLine & BackupFolderBrowser.SelectedPath, MsgBoxStyle.Information)
+            ' overwrite. If a cfg is missing or a backup already exists, that copy fails, the
+            ' earlier files stay in place and the error is shown instead of the success message.
+            Try
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\scout.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\scout.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\soldier.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\soldier.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\pyro.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\pyro.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\demoman.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\demoman.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\heavyweapons.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\heavyweapons.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\engineer.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\engineer.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\medic.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\medic.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\sniper.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\sniper.cfg")
+                My.Computer.FileSystem.CopyFile(TFdir & "\cfg\spy.cfg", BackupFolderBrowser.SelectedPath & "\classcfg-backup\spy.cfg")
+                MsgBox("Your backup has been saved at:" & vbNewLine & BackupFolderBrowser.SelectedPath, MsgBoxStyle.Information)
+            Catch ex As Exception
+                MsgBox("NOTE: Your backup could not be created:" & vbNewLine & ex.Message, MsgBoxStyle.Critical)
+            End Try
         End If
     End Sub
     Private Sub SelectTFDirectoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectTFDirectoryToolStripMenuItem.Click
@@ -201,6 +205,7 @@ Public Class Main
             INI.WertSchreiben(max, "File", file) : INI.WertSchreiben(max, "Size", other) : INI.WertSchreiben(max, "R", R)
             INI.WertSchreiben(max, "G", G) : INI.WertSchreiben(max, "B", B)
             MsgBox("Crosshair """ & xhairName & """ imported successfully", MsgBoxStyle.Information)
+            CrosshairCount_Changed()
         End If
         ' The path is reset on cancel too, so no later INI call reads or writes the imported file.
         INI.Pfad = AppDir & "\Settings\settings.ini"
@@ -223,6 +228,7 @@ Public Class Main
                 ' slot assignment is replaced.
                 My.Computer.FileSystem.CopyFile(ImportProfile.FileName, AppDir & "\Settings\settings.ini", True)
                 MsgBox("Profile imported successfully", MsgBoxStyle.Information)
+                CrosshairCount_Changed()
             Else
                 MsgBox("The Profile you select is out of date and can't be imported.", MsgBoxStyle.Critical)
             End If
@@ -479,7 +485,7 @@ Public Class Main
         Dim TFdir As String = INI.WertLesen("Settings", "tfdir", "", 1024)
         If Not My.Computer.FileSystem.DirectoryExists(INI.WertLesen("Settings", "tfdir", "", 1024)) Then
             MsgBox("NOTE: Your tf folder could not be found, to upgrade your crosshairs, its needed to have the directory." & vbNewLine & vbNewLine & "Press File > Select TF2 Directory... to find your directory.", MsgBoxStyle.Exclamation)
-        ElseIf Not TFdir.EndsWith("\team fortress 2\tf") Then
+        ElseIf Not TFdir.TrimEnd("\"c).EndsWith("\team fortress 2\tf", StringComparison.OrdinalIgnoreCase) Then
             MsgBox("NOTE: The tf folder you selected isn't the right location, you need to change the Directory." & vbNewLine & vbNewLine & "Press File > Select TF2 Directory... to find your directory", MsgBoxStyle.Exclamation)
         Else
             ' Export_Verify "1" asks for confirmation first. Any other value goes straight to

@@ -8,6 +8,7 @@ Public Class ClassTests
         AddCrosshair(Ini, "Dot")
         AddCrosshair(Ini, "Ring", "crosshair5", 2, 250, 0, 0)
         Ini.WertSchreiben("Classes", "Medic_Slot3", "1")
+        Ini.WertSchreiben("Classes", "Medic_Slot2", "")
         Run(Sub()
                 Forms.Main.Show()
                 Raise(Forms.Main.Medic, "Click")
@@ -16,6 +17,7 @@ Public Class ClassTests
                 Assert.Equal("Medic", Window.LB_Class.Text)
                 Assert.Equal({"<Default Crosshair>", "Dot", "Ring"}, Window.Slot2.Items.Cast(Of String))
                 Assert.Equal(1, Window.Slot3.SelectedIndex)
+                Assert.Equal(0, Window.Slot2.SelectedIndex)
                 Window.Slot2.SelectedIndex = 2
                 Assert.Equal(Color.FromArgb(250, 0, 0).ToArgb(), Window.Panel_Slot2.BackColor.ToArgb())
                 Assert.Equal(New Rectangle(16, 16, 32, 32), Window.Slot2_Preview.Bounds)
@@ -29,10 +31,12 @@ Public Class ClassTests
 
     <Fact>
     Sub UpgradeWritesTheConfigsAndClosesTheProgram()
-        Dim TF As String = TFFolder()
-        Dim Ini As INIDatei = Settings(TF)
+        Dim TF As String = TFFolder("Team Fortress 2")
+        Dim Ini As INIDatei = Settings(TF & "\")
         AddCrosshair(Ini, "Dot", "crosshair4", 24, 0, 255, 0, 80)
         Ini.WertSchreiben("Classes", "Soldier_Slot2", "1")
+        Ini.WertSchreiben("Classes", "Spy_Slot1", "1")
+        Ini.WertSchreiben("Classes", "Pyro_Slot1", "")
         Dim Window As Main = Nothing
         Run(Sub()
                 Window = Forms.Main
@@ -50,6 +54,8 @@ Public Class ClassTests
         Dim Scout As String = File.ReadAllText(Path.Combine(Cfg, "scout.cfg"))
         Assert.Contains("cl_crosshair_scale 32" & vbNewLine & "cl_crosshair_red 200", Scout)
         Assert.DoesNotContain("alias", Scout)
+        Assert.DoesNotContain("alias", File.ReadAllText(Path.Combine(Cfg, "pyro.cfg")))
+        Assert.Contains("bind 4 disguise", File.ReadAllText(Path.Combine(Cfg, "spy.cfg")))
         Assert.Contains("viewmodel_fov 54", File.ReadAllText(Path.Combine(Cfg, "default_crosshair.cfg")))
         Assert.Contains("bind q lastinv", File.ReadAllText(Path.Combine(Cfg, "default_binds.cfg")))
         Assert.Contains("exec default_crosshair", File.ReadAllText(Path.Combine(Cfg, "demoplay.cfg")))

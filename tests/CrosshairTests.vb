@@ -46,7 +46,9 @@ Public Class CrosshairTests
         WriteCrosshair(Xhair, "Crosshair", "Imported", "1", "75", "crosshair2", "16", "1", "2", "3")
         Run(Sub()
                 Forms.Main.Show()
+                Raise(Forms.Main.Scout, "Click")
                 Forms.Main.ImportCrosshairToolStripMenuItem.PerformClick()
+                Assert.Equal({"<Default Crosshair>", "First", "Imported"}, Forms.Classes.Slot1.Items.Cast(Of String))
             End Sub, Xhair.Pfad, "OK")
         Assert.Equal("2", Ini.WertLesen("Info", "max", "", 1024))
         Assert.Equal({"Imported", "1", "75", "crosshair2", "16", "1", "2", "3"}, CrosshairValues(Ini, "2"))
@@ -116,6 +118,7 @@ Public Class CrosshairTests
         Ini.WertSchreiben("Classes", "Scout_Slot1", "1")
         Ini.WertSchreiben("Classes", "Medic_Slot2", "2")
         Ini.WertSchreiben("Classes", "Spy_Slot3", "4")
+        Ini.WertSchreiben("Classes", "Pyro_Slot2", "")
         Run(Sub()
                 Forms.CrosshairManager.Show()
                 Forms.CrosshairManager.Crosshairs.SelectedIndex = 1

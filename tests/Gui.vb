@@ -152,11 +152,11 @@ Module Gui
     End Sub
 
     ''' <summary>
-    ''' Makes a new game folder, ".../team fortress 2/tf" with cfg in it, and returns the
+    ''' Makes a new game folder, ".../<Game>/tf" with cfg in it, and returns the
     ''' path the way the program checks it, with backslashes, which MONO_IOMAP=all maps.
     ''' </summary>
-    Function TFFolder() As String
-        Dim Folder As String = Path.Combine(Path.GetTempPath(), "xhair-" & Guid.NewGuid().ToString("N"), "team fortress 2", "tf")
+    Function TFFolder(Optional Game As String = "team fortress 2") As String
+        Dim Folder As String = Path.Combine(Path.GetTempPath(), "xhair-" & Guid.NewGuid().ToString("N"), Game, "tf")
         Directory.CreateDirectory(Path.Combine(Folder, "cfg"))
         Return Folder.Replace("/", "\")
     End Function

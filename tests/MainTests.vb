@@ -58,6 +58,11 @@ Public Class MainTests
         For Each Name In Names
             Assert.Equal("// " & Name, File.ReadAllText(Path.Combine(Target, "classcfg-backup", Name & ".cfg")))
         Next
+        Run(Sub()
+                Forms.Main.Show()
+                Forms.Main.CreateBackupToolStripMenuItem.PerformClick()
+            End Sub, Target, "OK")
+        Assert.Contains("could not be created", Messages.Last())
     End Sub
 
     <Fact>
@@ -74,7 +79,9 @@ Public Class MainTests
         Settings()
         Run(Sub()
                 Forms.Main.Show()
+                Raise(Forms.Main.Scout, "Click")
                 Forms.Main.ImportProfileToolStripMenuItem.PerformClick()
+                Assert.Equal({"<Default Crosshair>", "Exported"}, Forms.Classes.Slot1.Items.Cast(Of String))
             End Sub, Profile, "OK")
         Assert.Equal("Exported", Ini.WertLesen("1", "Name", "", 1024))
 

@@ -33,8 +33,8 @@ Public Class OptionsTests
                 Forms.Main.SelectTFDirectoryToolStripMenuItem.PerformClick()
                 Dim Window As FindTFdirectory = Forms.FindTFdirectory
                 Assert.False(Window.OK.Enabled)
-                Window.Directory.Text = TF.Replace("\tf", "\TF")
-                Assert.False(Window.OK.Enabled)
+                Window.Directory.Text = TFFolder("Team Fortress 2") & "\"
+                Assert.True(Window.OK.Enabled)
                 Window.Directory.Text = TF.Replace("team fortress 2", "team fortress 3")
                 Assert.False(Window.OK.Enabled)
                 Window.Directory.Text = TF
