@@ -156,7 +156,7 @@ Public Class CrosshairManager
     Private Sub EditCrosshair_Click(sender As Object, e As EventArgs) Handles EditCrosshair.Click
         CreateCrosshair.Text = "Edit Crosshair"
         CreateCrosshair.Edited.Visible = True
-        CreateCrosshair.Edited.Visible = True
+        CreateCrosshair.Crosshair_Slot.Visible = True
         CreateCrosshair.Crosshair_Name.Text = Crosshairs.SelectedItem
         ' The editor gets the 1-based slot number, not the list index.
         CreateCrosshair.Crosshair_Slot.Text = Crosshairs.SelectedIndex + 1

@@ -103,6 +103,7 @@ Public Class Main
             If INI.WertLesen(CStr(i), "Name", "", 1024) = "" Then
                 MsgBox("NOTE: A Value of the settings.ini file has been changed to an wrong value so it doesn't work anymore, please change it back or delete the settings.ini file, located in ""<ApplicationDirectory>\Settings\settings.ini""", MsgBoxStyle.Critical, "Settings Error")
                 Me.Close()
+                Exit For
             End If
         Next
     End Sub
