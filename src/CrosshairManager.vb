@@ -141,9 +141,11 @@ Public Class CrosshairManager
     End Sub
 
     ''' <summary>
-    ''' For a new preset, the edited marker and the slot field are hidden.
+    ''' For a new preset, the edited marker and the slot field are hidden. As in Main, an open
+    ''' editor is closed first, so that Load reads the new mode.
     ''' </summary>
     Private Sub NewCrosshair_Click(sender As Object, e As EventArgs) Handles NewCrosshair.Click
+        CreateCrosshair.Close()
         CreateCrosshair.Text = "Create Crosshair"
         CreateCrosshair.Edited.Visible = False
         CreateCrosshair.Crosshair_Slot.Visible = False
@@ -154,6 +156,7 @@ Public Class CrosshairManager
     ''' Opens the editor on the selected preset.
     ''' </summary>
     Private Sub EditCrosshair_Click(sender As Object, e As EventArgs) Handles EditCrosshair.Click
+        CreateCrosshair.Close()
         CreateCrosshair.Text = "Edit Crosshair"
         CreateCrosshair.Edited.Visible = True
         CreateCrosshair.Crosshair_Slot.Visible = True

@@ -265,7 +265,9 @@ Public Class Main
     End Sub
     Private Sub CreateCrosshairToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateCrosshairToolStripMenuItem.Click
         ' CreateCrosshair is one shared form. Create mode sets its title and hides Edited and
-        ' Crosshair_Slot, so these must be set before every Show.
+        ' Crosshair_Slot, so these must be set before every Show. An open editor is closed first,
+        ' because its Load, which reads the mode, runs only on a new form.
+        CreateCrosshair.Close()
         CreateCrosshair.Text = "Create Crosshair"
         CreateCrosshair.Edited.Visible = False : CreateCrosshair.Crosshair_Slot.Visible = False
         CreateCrosshair.Show()

@@ -8,6 +8,9 @@ Public Class CrosshairTests
         AddCrosshair(Ini, "First")
         Run(Sub()
                 Forms.Main.Show()
+                Forms.Main.CrosshairManagerToolStripMenuItem.PerformClick()
+                Forms.CrosshairManager.Crosshairs.SelectedIndex = 0
+                Forms.CrosshairManager.EditCrosshair.PerformClick()
                 Forms.Main.CreateCrosshairToolStripMenuItem.PerformClick()
                 Dim Editor As CreateCrosshair = Forms.CreateCrosshair
                 Editor.Crosshair_Name.Text = "Circle"
