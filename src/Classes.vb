@@ -30,7 +30,7 @@ Public Class Classes
         Slot1.Items.Add("<Default Crosshair>")
         Slot2.Items.Add("<Default Crosshair>")
         Slot3.Items.Add("<Default Crosshair>")
-        Dim i, l1, l2, l3, v1, v2, v3, a, b, c, d, e1, e2, e3, g, h, o, n, m, q, s, w, y, successful As Integer
+        Dim i, Index1, Index2, Index3 As Integer
         If Not max = 0 Then
             ' Items must be added in section order, because the item's position is what gets saved
             ' and later read back as the section number.
@@ -40,207 +40,206 @@ Public Class Classes
                 Slot3.Items.Add(INI.WertLesen(i, "Name", "", 1024))
             Next
         End If
-        ' Only one class branch can match, so the branches below reusing l1, l2, l3, v1 and v2 for
-        ' other classes do not clash.
+        ' Only one class branch can match, so every branch reads its keys into Index1 to Index3.
         If LB_Class.Text = "Scout" Then
-            l1 = Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024))
-            l2 = Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024))
-            l3 = Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024))
+            Index1 = Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024))
             ' Both branches give the same result. A stored index above max makes SelectedIndex
             ' throw ArgumentOutOfRangeException, so saved values must stay within 0 to max.
-            If l1 = 0 Then
+            If Index1 = 0 Then
                 ' Setting SelectedIndex raises SelectedIndexChanged. That handler writes the same
                 ' value straight back to the file and draws the preview, so loading alone rewrites
                 ' the class keys.
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = l1
+                Slot1.SelectedIndex = Index1
             End If
-            If l2 = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = l2
+                Slot2.SelectedIndex = Index2
             End If
-            If l3 = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = l3
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Soldier:
         If LB_Class.Text = "Soldier" Then
-            v1 = Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024))
-            v2 = Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024))
-            v3 = Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024))
-            If v1 = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = v1
+                Slot1.SelectedIndex = Index1
             End If
-            If v2 = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = v2
+                Slot2.SelectedIndex = Index2
             End If
-            If v3 = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = v3
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Pyro:
         If LB_Class.Text = "Pyro" Then
-            a = Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024))
-            b = Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024))
-            c = Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024))
-            If a = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = a
+                Slot1.SelectedIndex = Index1
             End If
-            If b = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = b
+                Slot2.SelectedIndex = Index2
             End If
-            If c = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = c
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Demoman:
         If LB_Class.Text = "Demoman" Then
-            d = Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024))
-            e1 = Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024))
-            e2 = Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024))
-            If d = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = d
+                Slot1.SelectedIndex = Index1
             End If
-            If e1 = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = e1
+                Slot2.SelectedIndex = Index2
             End If
-            If e2 = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = e2
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Heavy:
         If LB_Class.Text = "Heavy" Then
-            g = Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024))
-            h = Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024))
-            o = Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024))
-            If g = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = g
+                Slot1.SelectedIndex = Index1
             End If
-            If h = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = h
+                Slot2.SelectedIndex = Index2
             End If
-            If o = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = o
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Engineer:
         If LB_Class.Text = "Engineer" Then
-            n = Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024))
-            m = Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024))
-            q = Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024))
-            If n = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = n
+                Slot1.SelectedIndex = Index1
             End If
-            If m = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = m
+                Slot2.SelectedIndex = Index2
             End If
-            If q = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = q
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Medic:
         If LB_Class.Text = "Medic" Then
-            successful = Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024))
-            s = Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024))
-            w = Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024))
-            If successful = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = successful
+                Slot1.SelectedIndex = Index1
             End If
-            If s = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = s
+                Slot2.SelectedIndex = Index2
             End If
-            If w = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = w
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Sniper:
         If LB_Class.Text = "Sniper" Then
-            y = Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024))
-            l1 = Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024))
-            l2 = Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024))
-            If y = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = y
+                Slot1.SelectedIndex = Index1
             End If
-            If l1 = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = l1
+                Slot2.SelectedIndex = Index2
             End If
-            If l2 = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = l2
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
         ' Spy:
         If LB_Class.Text = "Spy" Then
-            l3 = Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024))
-            v1 = Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024))
-            v2 = Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024))
-            If l3 = 0 Then
+            Index1 = Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024))
+            Index2 = Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024))
+            Index3 = Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024))
+            If Index1 = 0 Then
                 Slot1.SelectedIndex = 0
             Else
-                Slot1.SelectedIndex = l3
+                Slot1.SelectedIndex = Index1
             End If
-            If v1 = 0 Then
+            If Index2 = 0 Then
                 Slot2.SelectedIndex = 0
             Else
-                Slot2.SelectedIndex = v1
+                Slot2.SelectedIndex = Index2
             End If
-            If v2 = 0 Then
+            If Index3 = 0 Then
                 Slot3.SelectedIndex = 0
             Else
-                Slot3.SelectedIndex = v2
+                Slot3.SelectedIndex = Index3
             End If
         End If
 
@@ -369,17 +368,17 @@ Public Class Classes
     ''' follow the same steps with their own keys and controls.
     ''' </summary>
     Private Sub Slot1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Slot1.SelectedIndexChanged
-        ' Name holds the list index, which is the value stored in the file.
-        Dim Name As Integer = Slot1.SelectedIndex
-        If LB_Class.Text = "Scout" Then INI.WertSchreiben("Classes", "Scout_Slot1", Name)
-        If LB_Class.Text = "Soldier" Then INI.WertSchreiben("Classes", "Soldier_Slot1", Name)
-        If LB_Class.Text = "Pyro" Then INI.WertSchreiben("Classes", "Pyro_Slot1", Name)
-        If LB_Class.Text = "Demoman" Then INI.WertSchreiben("Classes", "Demoman_Slot1", Name)
-        If LB_Class.Text = "Heavy" Then INI.WertSchreiben("Classes", "Heavy_Slot1", Name)
-        If LB_Class.Text = "Engineer" Then INI.WertSchreiben("Classes", "Engineer_Slot1", Name)
-        If LB_Class.Text = "Medic" Then INI.WertSchreiben("Classes", "Medic_Slot1", Name)
-        If LB_Class.Text = "Sniper" Then INI.WertSchreiben("Classes", "Sniper_Slot1", Name)
-        If LB_Class.Text = "Spy" Then INI.WertSchreiben("Classes", "Spy_Slot1", Name)
+        ' The list index is the value stored in the file.
+        Dim index As Integer = Slot1.SelectedIndex
+        If LB_Class.Text = "Scout" Then INI.WertSchreiben("Classes", "Scout_Slot1", index)
+        If LB_Class.Text = "Soldier" Then INI.WertSchreiben("Classes", "Soldier_Slot1", index)
+        If LB_Class.Text = "Pyro" Then INI.WertSchreiben("Classes", "Pyro_Slot1", index)
+        If LB_Class.Text = "Demoman" Then INI.WertSchreiben("Classes", "Demoman_Slot1", index)
+        If LB_Class.Text = "Heavy" Then INI.WertSchreiben("Classes", "Heavy_Slot1", index)
+        If LB_Class.Text = "Engineer" Then INI.WertSchreiben("Classes", "Engineer_Slot1", index)
+        If LB_Class.Text = "Medic" Then INI.WertSchreiben("Classes", "Medic_Slot1", index)
+        If LB_Class.Text = "Sniper" Then INI.WertSchreiben("Classes", "Sniper_Slot1", index)
+        If LB_Class.Text = "Spy" Then INI.WertSchreiben("Classes", "Spy_Slot1", index)
         ' Index 0 restores the full 64 by 64 preview and a black background. The image itself
         ' comes from CrosshairIcons below.
         If Slot1.SelectedIndex = 0 Then
@@ -388,7 +387,6 @@ Public Class Classes
             Slot1_Preview.Width = 64
             Panel_Slot1.BackColor = Color.FromArgb(255, 0, 0, 0)
         Else
-            Dim index As Integer = Slot1.SelectedIndex
             ' The crosshair's File, Size and R, G, B values are read from the section numbered
             ' like the list index.
             Dim file As String = INI.WertLesen(index, "File", "", 1024)
@@ -407,11 +405,11 @@ Public Class Classes
             ' Each Size step is 16 pixels. For example, Size 2 gives 32 pixels and an offset of 32
             ' - 16 = 16, centred in the 64 by 64 panel. Size 4 fills the panel exactly. Larger
             ' sizes give a negative offset and are clipped by the panel.
-            Dim s As Integer = siz * 16
-            Slot1_Preview.Height = s
-            Slot1_Preview.Width = s
-            ' s is always a multiple of 16, so s / 2 is a whole number and CInt does no rounding.
-            Slot1_Preview.Location = New Point(CInt(32 - (s / 2)), CInt(32 - (s / 2)))
+            Dim pixels As Integer = siz * 16
+            Slot1_Preview.Height = pixels
+            Slot1_Preview.Width = pixels
+            ' pixels is a multiple of 16, so halving it is exact and CInt does no rounding.
+            Slot1_Preview.Location = New Point(CInt(32 - (pixels / 2)), CInt(32 - (pixels / 2)))
 
             ' The crosshair colour is shown as the panel background around the preview image.
             ' Color.FromArgb throws ArgumentException if R, G or B falls outside 0 to 255.
@@ -426,16 +424,16 @@ Public Class Classes
     ''' Same steps as Slot1, using the Slot2 keys and controls.
     ''' </summary>
     Private Sub Slot2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Slot2.SelectedIndexChanged
-        Dim Name As Integer = Slot2.SelectedIndex
-        If LB_Class.Text = "Scout" Then INI.WertSchreiben("Classes", "Scout_Slot2", Name)
-        If LB_Class.Text = "Soldier" Then INI.WertSchreiben("Classes", "Soldier_Slot2", Name)
-        If LB_Class.Text = "Pyro" Then INI.WertSchreiben("Classes", "Pyro_Slot2", Name)
-        If LB_Class.Text = "Demoman" Then INI.WertSchreiben("Classes", "Demoman_Slot2", Name)
-        If LB_Class.Text = "Heavy" Then INI.WertSchreiben("Classes", "Heavy_Slot2", Name)
-        If LB_Class.Text = "Engineer" Then INI.WertSchreiben("Classes", "Engineer_Slot2", Name)
-        If LB_Class.Text = "Medic" Then INI.WertSchreiben("Classes", "Medic_Slot2", Name)
-        If LB_Class.Text = "Sniper" Then INI.WertSchreiben("Classes", "Sniper_Slot2", Name)
-        If LB_Class.Text = "Spy" Then INI.WertSchreiben("Classes", "Spy_Slot2", Name)
+        Dim index As Integer = Slot2.SelectedIndex
+        If LB_Class.Text = "Scout" Then INI.WertSchreiben("Classes", "Scout_Slot2", index)
+        If LB_Class.Text = "Soldier" Then INI.WertSchreiben("Classes", "Soldier_Slot2", index)
+        If LB_Class.Text = "Pyro" Then INI.WertSchreiben("Classes", "Pyro_Slot2", index)
+        If LB_Class.Text = "Demoman" Then INI.WertSchreiben("Classes", "Demoman_Slot2", index)
+        If LB_Class.Text = "Heavy" Then INI.WertSchreiben("Classes", "Heavy_Slot2", index)
+        If LB_Class.Text = "Engineer" Then INI.WertSchreiben("Classes", "Engineer_Slot2", index)
+        If LB_Class.Text = "Medic" Then INI.WertSchreiben("Classes", "Medic_Slot2", index)
+        If LB_Class.Text = "Sniper" Then INI.WertSchreiben("Classes", "Sniper_Slot2", index)
+        If LB_Class.Text = "Spy" Then INI.WertSchreiben("Classes", "Spy_Slot2", index)
         ' Index 0 resets size, position and the black background. The default image is set by
         ' CrosshairIcons.
         If Slot2.SelectedIndex = 0 Then
@@ -444,7 +442,6 @@ Public Class Classes
             Slot2_Preview.Width = 64
             Panel_Slot2.BackColor = Color.FromArgb(255, 0, 0, 0)
         Else
-            Dim index As Integer = Slot2.SelectedIndex
             Dim file As String = INI.WertLesen(index, "File", "", 1024)
             Dim siz As Integer = INI.WertLesen(index, "Size", "", 1024)
 
@@ -457,10 +454,10 @@ Public Class Classes
             If file = "crosshair7" Then Slot2_Preview.Image = My.Resources.mask_crosshair7
 
             ' Same 16-pixel step as Slot1. For example, Size 3 gives 48 pixels at offset 8.
-            Dim s As Integer = siz * 16
-            Slot2_Preview.Height = s
-            Slot2_Preview.Width = s
-            Slot2_Preview.Location = New Point(CInt(32 - (s / 2)), CInt(32 - (s / 2)))
+            Dim pixels As Integer = siz * 16
+            Slot2_Preview.Height = pixels
+            Slot2_Preview.Width = pixels
+            Slot2_Preview.Location = New Point(CInt(32 - (pixels / 2)), CInt(32 - (pixels / 2)))
 
             Panel_Slot2.BackColor = Color.FromArgb(255, INI.WertLesen(index, "R", "", 1024), INI.WertLesen(index, "G", "", 1024), INI.WertLesen(index, "B", "", 1024))
         End If
@@ -472,23 +469,22 @@ Public Class Classes
     ''' Same steps as Slot1, using the Slot3 keys and controls.
     ''' </summary>
     Private Sub Slot3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Slot3.SelectedIndexChanged
-        Dim Name As Integer = Slot3.SelectedIndex
-        If LB_Class.Text = "Scout" Then INI.WertSchreiben("Classes", "Scout_Slot3", Name)
-        If LB_Class.Text = "Soldier" Then INI.WertSchreiben("Classes", "Soldier_Slot3", Name)
-        If LB_Class.Text = "Pyro" Then INI.WertSchreiben("Classes", "Pyro_Slot3", Name)
-        If LB_Class.Text = "Demoman" Then INI.WertSchreiben("Classes", "Demoman_Slot3", Name)
-        If LB_Class.Text = "Heavy" Then INI.WertSchreiben("Classes", "Heavy_Slot3", Name)
-        If LB_Class.Text = "Engineer" Then INI.WertSchreiben("Classes", "Engineer_Slot3", Name)
-        If LB_Class.Text = "Medic" Then INI.WertSchreiben("Classes", "Medic_Slot3", Name)
-        If LB_Class.Text = "Sniper" Then INI.WertSchreiben("Classes", "Sniper_Slot3", Name)
-        If LB_Class.Text = "Spy" Then INI.WertSchreiben("Classes", "Spy_Slot3", Name)
+        Dim index As Integer = Slot3.SelectedIndex
+        If LB_Class.Text = "Scout" Then INI.WertSchreiben("Classes", "Scout_Slot3", index)
+        If LB_Class.Text = "Soldier" Then INI.WertSchreiben("Classes", "Soldier_Slot3", index)
+        If LB_Class.Text = "Pyro" Then INI.WertSchreiben("Classes", "Pyro_Slot3", index)
+        If LB_Class.Text = "Demoman" Then INI.WertSchreiben("Classes", "Demoman_Slot3", index)
+        If LB_Class.Text = "Heavy" Then INI.WertSchreiben("Classes", "Heavy_Slot3", index)
+        If LB_Class.Text = "Engineer" Then INI.WertSchreiben("Classes", "Engineer_Slot3", index)
+        If LB_Class.Text = "Medic" Then INI.WertSchreiben("Classes", "Medic_Slot3", index)
+        If LB_Class.Text = "Sniper" Then INI.WertSchreiben("Classes", "Sniper_Slot3", index)
+        If LB_Class.Text = "Spy" Then INI.WertSchreiben("Classes", "Spy_Slot3", index)
         If Slot3.SelectedIndex = 0 Then
             Slot3_Preview.Location = New Point(0, 0)
             Slot3_Preview.Height = 64
             Slot3_Preview.Width = 64
             Panel_Slot3.BackColor = Color.FromArgb(255, 0, 0, 0)
         Else
-            Dim index As Integer = Slot3.SelectedIndex
             Dim file As String = INI.WertLesen(index, "File", "", 1024)
             Dim siz As Integer = INI.WertLesen(index, "Size", "", 1024)
 
@@ -501,10 +497,10 @@ Public Class Classes
             If file = "crosshair7" Then Slot3_Preview.Image = My.Resources.mask_crosshair7
 
             ' Same 16-pixel step as Slot1. For example, Size 1 gives 16 pixels at offset 24.
-            Dim s As Integer = siz * 16
-            Slot3_Preview.Height = s
-            Slot3_Preview.Width = s
-            Slot3_Preview.Location = New Point(CInt(32 - (s / 2)), CInt(32 - (s / 2)))
+            Dim pixels As Integer = siz * 16
+            Slot3_Preview.Height = pixels
+            Slot3_Preview.Width = pixels
+            Slot3_Preview.Location = New Point(CInt(32 - (pixels / 2)), CInt(32 - (pixels / 2)))
 
             Panel_Slot3.BackColor = Color.FromArgb(255, INI.WertLesen(index, "R", "", 1024), INI.WertLesen(index, "G", "", 1024), INI.WertLesen(index, "B", "", 1024))
         End If
