@@ -7,24 +7,24 @@ Public Class Export
     ''' <summary>
     ''' Index of the waiting frame now shown, 0 to 3; Loading_Tick advances and wraps it.
     ''' </summary>
-    Dim Time As Integer = 0
+    Dim Frame As Integer = 0
     ''' <summary>
     ''' All file writing runs on the UI thread inside Load. Timer ticks come through the message
     ''' loop, so the waiting animation only advances once this handler returns.
     ''' </summary>
     Private Sub Export_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim Pfad As String = My.Application.Info.DirectoryPath
-        Dim NOTE, NOTE2, L1, L2, CLFD As String
-        Dim s, scout, soldier, pyro, demoman, heavy, engineer, medic, sniper, spy As StreamWriter
+        Dim AppDir As String = My.Application.Info.DirectoryPath
+        Dim NOTE, NOTE2, DemoEcho, StockBinds, StockCrosshair As String
+        Dim demoplay, scout, soldier, pyro, demoman, heavy, engineer, medic, sniper, spy As StreamWriter
         Dim xbind As String
-        Dim e_Scout, e_Spy As StreamWriter
+        Dim default_binds, default_crosshair As StreamWriter
         Dim INI As New INIDatei
         ' Main.Upgrade is never re-enabled here, because this form always ends by closing Main.
         Main.Upgrade.Enabled = False
         ' Starts the 300 ms frame timer. Its first tick shows frame 2, since frame 1 is the
         ' designer's initial image.
         Loading.Start()
-        INI.Pfad = Pfad & "\Settings\settings.ini"
+        INI.Pfad = AppDir & "\Settings\settings.ini"
         ' Root of the game folder; every output path is built as TFPath & "\cfg\<name>.cfg". If
         ' tfdir is missing, the "" default makes these paths start with "\cfg\", which resolves
         ' against the root of the current drive.
@@ -34,49 +34,49 @@ Public Class Export
                "//       Don't touch unless you know what you're doing," & vbNewLine & _
                "//       one wrong letter can broke the whole config."
         NOTE2 = "//" & vbNewLine & "//       This config is made for demoplaying and recording," & vbNewLine & "//       It will disable the Custom Crosshair Switching between" & vbNewLine & "//       weapons, if you want to undo it, just restart Team Fortress 2"
-        L1 = "echo --> TF2 DEMO PLAYBACK CONFIGURATIONS SUCCESSFULLY LOADED!!! <--" & vbNewLine & "echo" & vbNewLine & "echo NOTE: This config is made for demoplaying and recording," & vbNewLine & "echo It will disable the Custom Crosshair Switching between" & vbNewLine & "echo weapons, if you want to undo it, just restart Team Fortress 2"
+        DemoEcho = "echo --> TF2 DEMO PLAYBACK CONFIGURATIONS SUCCESSFULLY LOADED!!! <--" & vbNewLine & "echo" & vbNewLine & "echo NOTE: This config is made for demoplaying and recording," & vbNewLine & "echo It will disable the Custom Crosshair Switching between" & vbNewLine & "echo weapons, if you want to undo it, just restart Team Fortress 2"
         ' Empty aliases named after the crosshair and viewmodel commands. Per NOTE2, they stop the
         ' per-weapon crosshair switching until the game restarts.
         xbind = "alias cl_crosshair_file """"" & vbNewLine & "alias cl_crosshair_scale """"" & vbNewLine & "alias cl_crosshair_red """"" & vbNewLine & "alias cl_crosshair_green """"" & vbNewLine & "alias cl_crosshair_blue """"" & vbNewLine & "alias r_drawviewmodel """""
         ' Stock crosshair block, written as default_crosshair.cfg and used for classes with no
         ' custom slots. If Default_ViewmdlFov is empty, the last line is "viewmodel_fov" with no
         ' value.
-        CLFD = "cl_crosshair_file """"" & vbNewLine & "cl_crosshair_scale 32" & vbNewLine & "cl_crosshair_red 200" & vbNewLine & "cl_crosshair_green 200" & vbNewLine & "cl_crosshair_blue 200" & vbNewLine & "r_drawviewmodel 1" & vbNewLine & "viewmodel_fov " & INI.WertLesen("Settings", "Default_ViewmdlFov", "", 1024)
+        StockCrosshair = "cl_crosshair_file """"" & vbNewLine & "cl_crosshair_scale 32" & vbNewLine & "cl_crosshair_red 200" & vbNewLine & "cl_crosshair_green 200" & vbNewLine & "cl_crosshair_blue 200" & vbNewLine & "r_drawviewmodel 1" & vbNewLine & "viewmodel_fov " & INI.WertLesen("Settings", "Default_ViewmdlFov", "", 1024)
         ' Stock weapon-key and wheel binds. They are written as default_binds.cfg and inlined into
         ' class files whose three slots are all "0".
-        L2 = "bind 1 slot1" & vbNewLine & "bind 2 slot2" & vbNewLine & "bind 3 slot3" & vbNewLine & "bind 4 slot4" & vbNewLine & "bind 5 slot5" & vbNewLine & "bind q lastinv" & vbNewLine & "bind mwheelup invprev" & vbNewLine & "bind mwheeldown invnext"
+        StockBinds = "bind 1 slot1" & vbNewLine & "bind 2 slot2" & vbNewLine & "bind 3 slot3" & vbNewLine & "bind 4 slot4" & vbNewLine & "bind 5 slot5" & vbNewLine & "bind q lastinv" & vbNewLine & "bind mwheelup invprev" & vbNewLine & "bind mwheeldown invnext"
 
         ' Each StreamWriter here is opened with the plain path constructor, so any existing file
         ' is replaced, not appended to. If any open or write throws, Load stops: files already
         ' closed stay written, later ones are not, and LoadEnd never starts, so no success message
         ' appears.
-        s = New StreamWriter(TFPath & "\cfg\demoplay.cfg") 'DemoPlay writing
-        s.WriteLine(NOTE)
-        s.WriteLine(NOTE2)
-        s.WriteLine()
-        s.WriteLine(L1)
-        s.WriteLine()
+        demoplay = New StreamWriter(TFPath & "\cfg\demoplay.cfg") 'DemoPlay writing
+        demoplay.WriteLine(NOTE)
+        demoplay.WriteLine(NOTE2)
+        demoplay.WriteLine()
+        demoplay.WriteLine(DemoEcho)
+        demoplay.WriteLine()
         ' Order matters: the defaults run first, while cl_crosshair_* and r_drawviewmodel are
         ' still real commands. xbind then shadows those names.
-        s.WriteLine("exec default_crosshair")
-        s.WriteLine("exec default_binds")
-        s.WriteLine()
+        demoplay.WriteLine("exec default_crosshair")
+        demoplay.WriteLine("exec default_binds")
+        demoplay.WriteLine()
         ' Must come after both exec lines above, or the stock crosshair values would go to the
         ' empty aliases instead.
-        s.WriteLine(xbind)
-        s.Close()
+        demoplay.WriteLine(xbind)
+        demoplay.Close()
 
         ' demoplay.cfg execs this file and default_binds.cfg by name. All three files are
         ' rewritten together in this handler.
-        e_Spy = New StreamWriter(TFPath & "\cfg\default_crosshair.cfg") 'writing crosshair
-        e_Spy.WriteLine(NOTE & vbNewLine & vbNewLine & CLFD)
-        e_Spy.Close()
+        default_crosshair = New StreamWriter(TFPath & "\cfg\default_crosshair.cfg") 'writing crosshair
+        default_crosshair.WriteLine(NOTE & vbNewLine & vbNewLine & StockCrosshair)
+        default_crosshair.Close()
 
-        ' Holds the same text as L2, so demo playback gets back the plain slot keys and wheel
-        ' binds.
-        e_Scout = New StreamWriter(TFPath & "\cfg\default_binds.cfg") 'bind config
-        e_Scout.WriteLine(NOTE & vbNewLine & vbNewLine & L2)
-        e_Scout.Close()
+        ' Holds the same text as StockBinds, so demo playback gets back the plain slot keys and
+        ' wheel binds.
+        default_binds = New StreamWriter(TFPath & "\cfg\default_binds.cfg") 'bind config
+        default_binds.WriteLine(NOTE & vbNewLine & vbNewLine & StockBinds)
+        default_binds.Close()
 
         ' Each slot value from [Classes] names an INI section that holds that slot's crosshair. It
         ' passes through Integer, so it must be numeric. Example: Scout_Slot1=03 becomes 3, and
@@ -88,7 +88,7 @@ Public Class Export
         ' the file get the plain default block and binds, with no aliases. Val reads a missing or
         ' empty key as 0 too.
         If Val(INI.WertLesen("Classes", "Scout_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Scout_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Scout_Slot3", "", 1024)) = 0 Then
-            scout.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            scout.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             ' A default slot still goes through the alias so the wheel and q rebinding from MW1
             ' stays in effect; only the crosshair comes from default_crosshair.cfg.
@@ -152,7 +152,7 @@ Public Class Export
         ' Same layout as the Scout file. Only the file name, INI keys and alias names differ; the
         ' Q1, Q2 and MW1–MW3 aliases are redefined each time a class file is executed.
         If Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Soldier_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Soldier_Slot3", "", 1024)) = 0 Then
-            soldier.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            soldier.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Soldier_Slot1", "", 1024)) = 0 Then
                 soldier.WriteLine("alias rocketlauncher ""slot1;exec default_crosshair;MW1""")
@@ -198,7 +198,7 @@ Public Class Export
         pyro = New StreamWriter(TFPath & "\cfg\pyro.cfg") 'Pyro writing
         pyro.WriteLine(NOTE & vbNewLine)
         If Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Pyro_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Pyro_Slot3", "", 1024)) = 0 Then
-            pyro.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            pyro.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Pyro_Slot1", "", 1024)) = 0 Then
                 pyro.WriteLine("alias flamethower ""slot1;exec default_crosshair;MW1""")
@@ -239,11 +239,11 @@ Public Class Export
         pyro.Close()
 
         ' Same layout as the Scout file, with nadelauncher as the first weapon.
-        Dim xf_d1, xf_d2, xf_d3 As Integer '[dm]
+        Dim xf_d1, xf_d2, xf_d3 As Integer 'Demoman
         demoman = New StreamWriter(TFPath & "\cfg\demoman.cfg") 'Demoman writing
         demoman.WriteLine(NOTE & vbNewLine)
         If Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Demoman_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Demoman_Slot3", "", 1024)) = 0 Then
-            demoman.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            demoman.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Demoman_Slot1", "", 1024)) = 0 Then
                 demoman.WriteLine("alias nadelauncher ""slot1;exec default_crosshair;MW1""")
@@ -288,7 +288,7 @@ Public Class Export
         heavy = New StreamWriter(TFPath & "\cfg\heavyweapons.cfg") 'Heavy writing
         heavy.WriteLine(NOTE & vbNewLine)
         If Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Heavy_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Heavy_Slot3", "", 1024)) = 0 Then
-            heavy.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            heavy.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Heavy_Slot1", "", 1024)) = 0 Then
                 heavy.WriteLine("alias minigun ""slot1;exec default_crosshair;MW1""")
@@ -334,7 +334,7 @@ Public Class Export
         engineer = New StreamWriter(TFPath & "\cfg\engineer.cfg") 'Engineer writing
         engineer.WriteLine(NOTE & vbNewLine)
         If Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Engineer_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Engineer_Slot3", "", 1024)) = 0 Then
-            engineer.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            engineer.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Engineer_Slot1", "", 1024)) = 0 Then
                 engineer.WriteLine("alias shotgun ""slot1;exec default_crosshair;MW1""")
@@ -389,7 +389,7 @@ Public Class Export
         medic = New StreamWriter(TFPath & "\cfg\medic.cfg") 'Medic writing
         medic.WriteLine(NOTE & vbNewLine)
         If Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Medic_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Medic_Slot3", "", 1024)) = 0 Then
-            medic.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            medic.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Medic_Slot1", "", 1024)) = 0 Then
                 medic.WriteLine("alias syringegun ""slot1;exec default_crosshair;MW1""")
@@ -433,7 +433,7 @@ Public Class Export
         sniper = New StreamWriter(TFPath & "\cfg\sniper.cfg") 'Sniper writing
         sniper.WriteLine(NOTE & vbNewLine)
         If Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Sniper_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Sniper_Slot3", "", 1024)) = 0 Then
-            sniper.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            sniper.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Sniper_Slot1", "", 1024)) = 0 Then
                 sniper.WriteLine("alias sniperrifle ""slot1;exec default_crosshair;MW1""")
@@ -479,7 +479,7 @@ Public Class Export
         spy = New StreamWriter(TFPath & "\cfg\spy.cfg") 'Spy writing
         spy.WriteLine(NOTE & vbNewLine)
         If Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Spy_Slot2", "", 1024)) = 0 And Val(INI.WertLesen("Classes", "Spy_Slot3", "", 1024)) = 0 Then
-            spy.WriteLine(CLFD & vbNewLine & vbNewLine & L2)
+            spy.WriteLine(StockCrosshair & vbNewLine & vbNewLine & StockBinds)
         Else
             If Val(INI.WertLesen("Classes", "Spy_Slot1", "", 1024)) = 0 Then
                 spy.WriteLine("alias revolver ""slot1;exec default_crosshair;MW1""")
@@ -527,20 +527,20 @@ Public Class Export
         LoadEnd.Start()
     End Sub
     ''' <summary>
-    ''' Advances Time as 1, 2, 3, 0, showing frames 2, 3, 4, 1. At 300 ms per tick, one full loop
+    ''' Advances Frame as 1, 2, 3, 0, showing frames 2, 3, 4, 1. At 300 ms per tick, one full loop
     ''' takes 1200 ms.
     ''' </summary>
     Private Sub Loading_Tick(sender As Object, e As EventArgs) Handles Loading.Tick
-        Time = Time + 1
-        ' The wrap keeps Time in 0–3 so exactly one branch below matches on every tick.
-        If Time > 3 Then Time = 0
-        If Time = 0 Then
+        Frame = Frame + 1
+        ' The wrap keeps Frame in 0–3 so exactly one branch below matches on every tick.
+        If Frame > 3 Then Frame = 0
+        If Frame = 0 Then
             LoadingButton.Image = My.Resources.ico_waiting1
-        ElseIf Time = 1 Then
+        ElseIf Frame = 1 Then
             LoadingButton.Image = My.Resources.ico_waiting2
-        ElseIf Time = 2 Then
+        ElseIf Frame = 2 Then
             LoadingButton.Image = My.Resources.ico_waiting3
-        ElseIf Time = 3 Then
+        ElseIf Frame = 3 Then
             LoadingButton.Image = My.Resources.ico_waiting4
         End If
     End Sub
