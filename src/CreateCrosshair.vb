@@ -1,7 +1,7 @@
 Public Class CreateCrosshair
     Dim AppDir As String = My.Application.Info.DirectoryPath
     Dim INI As New INIDatei
-    Dim Create_Crosshair As Integer
+    Dim Slot As Integer
     Dim Edit As Boolean
 
     Private Sub CreateCrosshair_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -18,38 +18,38 @@ Public Class CreateCrosshair
             Edit = True
             OK.Text = "Accept"
             OK.Image = My.Resources.page_edit
-            Create_Crosshair = Crosshair_Slot.Text
+            Slot = Crosshair_Slot.Text
             ' NumericUpDown.Value throws if the stored number is outside 54 to 120.
-            ViewmdlFov_Size.Value = INI.WertLesen(Create_Crosshair, "ViewmdlFov", "", 1024)
-            If INI.WertLesen(Create_Crosshair, "Size", "", 1024) = 0 Then
+            ViewmdlFov_Size.Value = INI.WertLesen(Slot, "ViewmdlFov", "", 1024)
+            If INI.WertLesen(Slot, "Size", "", 1024) = 0 Then
                 HideCrosshair.Checked = True
             Else
                 HideCrosshair.Checked = False
                 ' An unmatched File value keeps index 0, which was set at the start of Load.
-                If INI.WertLesen(Create_Crosshair, "File", "", 1024) = "crosshair1" Then
+                If INI.WertLesen(Slot, "File", "", 1024) = "crosshair1" Then
                     Crosshair_File.SelectedIndex = 0
-                ElseIf INI.WertLesen(Create_Crosshair, "File", "", 1024) = "crosshair2" Then
+                ElseIf INI.WertLesen(Slot, "File", "", 1024) = "crosshair2" Then
                     Crosshair_File.SelectedIndex = 1
-                ElseIf INI.WertLesen(Create_Crosshair, "File", "", 1024) = "crosshair3" Then
+                ElseIf INI.WertLesen(Slot, "File", "", 1024) = "crosshair3" Then
                     Crosshair_File.SelectedIndex = 2
-                ElseIf INI.WertLesen(Create_Crosshair, "File", "", 1024) = "crosshair4" Then
+                ElseIf INI.WertLesen(Slot, "File", "", 1024) = "crosshair4" Then
                     Crosshair_File.SelectedIndex = 3
-                ElseIf INI.WertLesen(Create_Crosshair, "File", "", 1024) = "crosshair5" Then
+                ElseIf INI.WertLesen(Slot, "File", "", 1024) = "crosshair5" Then
                     Crosshair_File.SelectedIndex = 4
-                ElseIf INI.WertLesen(Create_Crosshair, "File", "", 1024) = "crosshair6" Then
+                ElseIf INI.WertLesen(Slot, "File", "", 1024) = "crosshair6" Then
                     Crosshair_File.SelectedIndex = 5
-                ElseIf INI.WertLesen(Create_Crosshair, "File", "", 1024) = "crosshair7" Then
+                ElseIf INI.WertLesen(Slot, "File", "", 1024) = "crosshair7" Then
                     Crosshair_File.SelectedIndex = 6
                 End If
                 ' The stored size must lie between 8 and 128.
-                Crosshair_Size.Value = INI.WertLesen(Create_Crosshair, "Size", "", 1024)
+                Crosshair_Size.Value = INI.WertLesen(Slot, "Size", "", 1024)
                 ' Each stored channel must be between 0 and 255, or FromArgb throws.
-                Create_Color.Color = Color.FromArgb(255, INI.WertLesen(Create_Crosshair, "R", "", 1024), INI.WertLesen(Create_Crosshair, "G", "", 1024), INI.WertLesen(Create_Crosshair, "B", "", 1024))
-                Color_Preview.BackColor = Color.FromArgb(255, INI.WertLesen(Create_Crosshair, "R", "", 1024), INI.WertLesen(Create_Crosshair, "G", "", 1024), INI.WertLesen(Create_Crosshair, "B", "", 1024))
-                Panel_Crosshair.BackColor = Color.FromArgb(255, INI.WertLesen(Create_Crosshair, "R", "", 1024), INI.WertLesen(Create_Crosshair, "G", "", 1024), INI.WertLesen(Create_Crosshair, "B", "", 1024))
+                Create_Color.Color = Color.FromArgb(255, INI.WertLesen(Slot, "R", "", 1024), INI.WertLesen(Slot, "G", "", 1024), INI.WertLesen(Slot, "B", "", 1024))
+                Color_Preview.BackColor = Color.FromArgb(255, INI.WertLesen(Slot, "R", "", 1024), INI.WertLesen(Slot, "G", "", 1024), INI.WertLesen(Slot, "B", "", 1024))
+                Panel_Crosshair.BackColor = Color.FromArgb(255, INI.WertLesen(Slot, "R", "", 1024), INI.WertLesen(Slot, "G", "", 1024), INI.WertLesen(Slot, "B", "", 1024))
             End If
             ' Any ShowVmdl value other than 1 counts as a hidden weapon.
-            If INI.WertLesen(Create_Crosshair, "ShowVmdl", "", 1024) = 1 Then
+            If INI.WertLesen(Slot, "ShowVmdl", "", 1024) = 1 Then
                 HideWeapon.Checked = False
             Else
                 HideWeapon.Checked = True
@@ -167,37 +167,37 @@ Public Class CreateCrosshair
             Return
         End If
         If Edit = True Then
-            Create_Crosshair = Crosshair_Slot.Text
+            Slot = Crosshair_Slot.Text
         Else
             Dim max As Integer
             ' A new preset takes slot max + 1, and the counter is saved before the section is
             ' written. For example, max 3 gives section 4.
             max = INI.WertLesen("Info", "max", "", 1024) + 1
             INI.WertSchreiben("Info", "max", max)
-            Create_Crosshair = max
+            Slot = max
         End If
 
-        INI.WertSchreiben(Create_Crosshair, "Name", Crosshair_Name.Text)
+        INI.WertSchreiben(Slot, "Name", Crosshair_Name.Text)
         If HideWeapon.Checked = True Then
-            INI.WertSchreiben(Create_Crosshair, "ShowVmdl", "0")
+            INI.WertSchreiben(Slot, "ShowVmdl", "0")
         Else
-            INI.WertSchreiben(Create_Crosshair, "ShowVmdl", "1")
+            INI.WertSchreiben(Slot, "ShowVmdl", "1")
         End If
-        INI.WertSchreiben(Create_Crosshair, "ViewmdlFov", ViewmdlFov_Size.Value)
+        INI.WertSchreiben(Slot, "ViewmdlFov", ViewmdlFov_Size.Value)
         If HideCrosshair.Checked = True Then
             ' A hidden crosshair is saved as Size 0 with black, which Load reads back as hidden.
-            INI.WertSchreiben(Create_Crosshair, "File", "crosshair1")
-            INI.WertSchreiben(Create_Crosshair, "Size", "0")
-            INI.WertSchreiben(Create_Crosshair, "R", "0")
-            INI.WertSchreiben(Create_Crosshair, "G", "0")
-            INI.WertSchreiben(Create_Crosshair, "B", "0")
+            INI.WertSchreiben(Slot, "File", "crosshair1")
+            INI.WertSchreiben(Slot, "Size", "0")
+            INI.WertSchreiben(Slot, "R", "0")
+            INI.WertSchreiben(Slot, "G", "0")
+            INI.WertSchreiben(Slot, "B", "0")
         Else
             ' The item text, such as crosshair3, is the value Load compares against.
-            INI.WertSchreiben(Create_Crosshair, "File", Crosshair_File.Text)
-            INI.WertSchreiben(Create_Crosshair, "Size", Crosshair_Size.Value)
-            INI.WertSchreiben(Create_Crosshair, "R", Panel_Crosshair.BackColor.R)
-            INI.WertSchreiben(Create_Crosshair, "G", Panel_Crosshair.BackColor.G)
-            INI.WertSchreiben(Create_Crosshair, "B", Panel_Crosshair.BackColor.B)
+            INI.WertSchreiben(Slot, "File", Crosshair_File.Text)
+            INI.WertSchreiben(Slot, "Size", Crosshair_Size.Value)
+            INI.WertSchreiben(Slot, "R", Panel_Crosshair.BackColor.R)
+            INI.WertSchreiben(Slot, "G", Panel_Crosshair.BackColor.G)
+            INI.WertSchreiben(Slot, "B", Panel_Crosshair.BackColor.B)
         End If
 
         If Edit = True Then
