@@ -77,7 +77,7 @@ Public Class CrosshairManager
             Dim size As Integer = INI.WertLesen(slot, "Size", "", 1024)
             ' Size is scaled by 16 px. Size 4 gives 64 px and size 8 gives 128 px, which fills the
             ' 128 px panel.
-            Dim ppmSize As Integer = size * 16
+            Dim pixels As Integer = size * 16
             If file = "crosshair1" Then
                 Crosshair.Image = My.Resources.mask_crosshair1
             ElseIf file = "crosshair2" Then
@@ -94,11 +94,11 @@ Public Class CrosshairManager
                 Crosshair.Image = My.Resources.mask_crosshair7
             End If
 
-            Crosshair.Height = ppmSize
-            Crosshair.Width = ppmSize
+            Crosshair.Height = pixels
+            Crosshair.Width = pixels
             ' This centres the image in the 128 px panel. For 64 px the offset is 64 - 32 = 32.
-            ' ppmSize is always a multiple of 16, so the halving is exact.
-            Crosshair.Location = New Point(64 - ppmSize / 2, 64 - ppmSize / 2)
+            ' pixels is always a multiple of 16, so the halving is exact.
+            Crosshair.Location = New Point(64 - pixels / 2, 64 - pixels / 2)
 
             ' R, G and B must each be 0 to 255, or Color.FromArgb throws.
             Panel_Crosshair.BackColor = Color.FromArgb(255, INI.WertLesen(slot, "R", "", 1024), INI.WertLesen(slot, "G", "", 1024), INI.WertLesen(slot, "B", "", 1024))
@@ -180,7 +180,6 @@ Public Class CrosshairManager
         CreateCrosshair.Close()
 
         Dim delslot As Integer
-        Dim firstslot As Integer
         Dim slot As Integer
         ' max is read again from the file, not taken from the field.
         max = INI.WertLesen("Info", "max", "", 1024)
@@ -351,15 +350,13 @@ Public Class CrosshairManager
             INI.WertSchreiben("Classes", "Spy_Slot3", INI.WertLesen("Classes", "Spy_Slot3", "", 1024) - 1)
         End If
 
-        ' firstslot is the same value as delslot.
-        firstslot = Crosshairs.SelectedIndex + 1
         max = INI.WertLesen("Info", "max", "", 1024)
 
         ' Each section from the deleted slot up is overwritten with the one above it. Deleting 2
         ' of 4 copies 3→2, 4→3, and then 5→4. Section 5 does not exist, but section 4 is removed
         ' afterwards. A new per-preset key has to be added to this copy and to both swap routines,
         ' or its value stays behind on the old slot number.
-        For slot = firstslot To max
+        For slot = delslot To max
             INI.WertSchreiben(slot, "Name", INI.WertLesen(slot + 1, "Name", "", 1024))
             INI.WertSchreiben(slot, "ShowVmdl", INI.WertLesen(slot + 1, "ShowVmdl", "", 1024))
             INI.WertSchreiben(slot, "ViewmdlFov", INI.WertLesen(slot + 1, "ViewmdlFov", "", 1024))

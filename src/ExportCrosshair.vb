@@ -42,13 +42,12 @@ Public Class ExportCrosshair
         Else
             INI.Pfad = AppDir & "\Settings\settings.ini"
             Dim nummer As Integer = Crosshairs.SelectedIndex + 1
-            Dim name As String = INI.WertLesen(nummer, "Name", "", 1024)
             Dim mask As String = INI.WertLesen(nummer, "File", "", 1024)
             Dim size As Integer = INI.WertLesen(nummer, "Size", "", 1024)
 
-            Dim [r] As Integer = INI.WertLesen(nummer, "R", "", 1024)
-            Dim [g] As Integer = INI.WertLesen(nummer, "G", "", 1024)
-            Dim [b] As Integer = INI.WertLesen(nummer, "B", "", 1024)
+            Dim r As Integer = INI.WertLesen(nummer, "R", "", 1024)
+            Dim g As Integer = INI.WertLesen(nummer, "G", "", 1024)
+            Dim b As Integer = INI.WertLesen(nummer, "B", "", 1024)
 
             ' A File value outside crosshair1 to crosshair7 leaves the previous image in place.
             If mask = "crosshair1" Then
@@ -67,17 +66,17 @@ Public Class ExportCrosshair
                 Crosshair.Image = My.Resources.mask_crosshair7
             End If
 
-            Dim se As Integer = size * 16
-            Crosshair.Height = se
-            Crosshair.Width = se
+            Dim pixels As Integer = size * 16
+            Crosshair.Height = pixels
+            Crosshair.Width = pixels
 
             ' Size is a multiple of 16, so half of it is always whole and the picture sits centred
             ' in the 64-pixel panel. Size 2 gives 32 pixels at (16, 16); size 4 fills the panel at
             ' (0, 0).
-            Crosshair.Location = New Point(((32) - (se / 2)), ((32) - (se / 2)))
+            Crosshair.Location = New Point(32 - pixels / 2, 32 - pixels / 2)
 
             ' The crosshair colour is shown as the panel background behind the picture.
-            Panel_Crosshair.BackColor = Color.FromArgb(255, [r], [g], [b])
+            Panel_Crosshair.BackColor = Color.FromArgb(255, r, g, b)
         End If
     End Sub
 
@@ -96,9 +95,9 @@ Public Class ExportCrosshair
             Dim file As String = INI.WertLesen(nummer, "File", "", 1024)
             Dim size As String = INI.WertLesen(nummer, "Size", "", 1024)
 
-            Dim [r] As String = INI.WertLesen(nummer, "R", "", 1024)
-            Dim [g] As String = INI.WertLesen(nummer, "G", "", 1024)
-            Dim [b] As String = INI.WertLesen(nummer, "B", "", 1024)
+            Dim r As String = INI.WertLesen(nummer, "R", "", 1024)
+            Dim g As String = INI.WertLesen(nummer, "G", "", 1024)
+            Dim b As String = INI.WertLesen(nummer, "B", "", 1024)
 
             ' Every value must be read before this line, because the same object then points at
             ' the export file for the writes below.
