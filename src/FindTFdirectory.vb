@@ -1,6 +1,6 @@
 Public Class FindTFdirectory
     Dim AppDir As String = My.Application.Info.DirectoryPath
-    Dim INIFile As New INIDatei
+    Dim INI As New INIDatei
 
     Sub New()
         ' Dieser Aufruf ist für den Windows Form-Designer erforderlich.
@@ -9,7 +9,6 @@ Public Class FindTFdirectory
     End Sub
 
     Private Sub FindTFdirectory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim INI As New INIDatei
         INI.Pfad = AppDir & "\Settings\settings.ini"
         ' Setting Text raises TextChanged, so the stored folder is checked as soon as the form
         ' opens.
@@ -42,9 +41,9 @@ Public Class FindTFdirectory
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        INIFile.Pfad = AppDir & "\Settings\settings.ini"
+        INI.Pfad = AppDir & "\Settings\settings.ini"
         ' This is the same key the load step reads back.
-        INIFile.WertSchreiben("Settings", "tfdir", Directory.Text)
+        INI.WertSchreiben("Settings", "tfdir", Directory.Text)
         MsgBox("Directory changed successfully", MsgBoxStyle.Information, "Directory changed")
         Me.Close()
         Main.Show()
