@@ -186,14 +186,14 @@ Public Class Main
     End Sub
     Private Sub ImportCrosshairToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportCrosshairToolStripMenuItem.Click
         Dim ImportCrosshair As New OpenFileDialog
-        Dim xhairName As String, vmdlfov As String, other As String, file As String
+        Dim xhairName As String, vmdlfov As String, xhairSize As String, file As String
         Dim vmdl As String, R As String, G As String, B As String
         ImportCrosshair.Title = "Import Crosshair"
         ImportCrosshair.Filter = "Crosshairs (*.xhair)|*.xhair"
         If ImportCrosshair.ShowDialog = Windows.Forms.DialogResult.OK Then
             INI.Pfad = ImportCrosshair.FileName
             xhairName = INI.WertLesen("Crosshair", "Name", "", 1024) : vmdl = INI.WertLesen("Crosshair", "ShowVmdl", "", 1024) : vmdlfov = INI.WertLesen("Crosshair", "ViewmdlFov", "", 1024)
-            file = INI.WertLesen("Crosshair", "File", "", 1024) : other = INI.WertLesen("Crosshair", "Size", "", 1024) : R = INI.WertLesen("Crosshair", "R", "", 1024)
+            file = INI.WertLesen("Crosshair", "File", "", 1024) : xhairSize = INI.WertLesen("Crosshair", "Size", "", 1024) : R = INI.WertLesen("Crosshair", "R", "", 1024)
             G = INI.WertLesen("Crosshair", "G", "", 1024) : B = INI.WertLesen("Crosshair", "B", "", 1024)
             ' INI holds a single path, so all fields are read from the .xhair file first. The path
             ' switches back to settings.ini only before appending.
@@ -203,7 +203,7 @@ Public Class Main
             max = INI.WertLesen("Info", "max", "", 1024) + 1
             INI.WertSchreiben("Info", "max", max)
             INI.WertSchreiben(max, "Name", xhairName) : INI.WertSchreiben(max, "ShowVmdl", vmdl) : INI.WertSchreiben(max, "ViewmdlFov", vmdlfov)
-            INI.WertSchreiben(max, "File", file) : INI.WertSchreiben(max, "Size", other) : INI.WertSchreiben(max, "R", R)
+            INI.WertSchreiben(max, "File", file) : INI.WertSchreiben(max, "Size", xhairSize) : INI.WertSchreiben(max, "R", R)
             INI.WertSchreiben(max, "G", G) : INI.WertSchreiben(max, "B", B)
             MsgBox("Crosshair """ & xhairName & """ imported successfully", MsgBoxStyle.Information)
             CrosshairCount_Changed()
@@ -486,7 +486,7 @@ Public Class Main
     End Sub
     Private Sub Upgrade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Upgrade.Click
         Dim TFdir As String = INI.WertLesen("Settings", "tfdir", "", 1024)
-        If Not My.Computer.FileSystem.DirectoryExists(INI.WertLesen("Settings", "tfdir", "", 1024)) Then
+        If Not My.Computer.FileSystem.DirectoryExists(TFdir) Then
             MsgBox("NOTE: Your tf folder could not be found, to upgrade your crosshairs, its needed to have the directory." & vbNewLine & vbNewLine & "Press File > Select TF2 Directory... to find your directory.", MsgBoxStyle.Exclamation)
         ElseIf Not TFdir.TrimEnd("\"c).EndsWith("\team fortress 2\tf", StringComparison.OrdinalIgnoreCase) Then
             MsgBox("NOTE: The tf folder you selected isn't the right location, you need to change the Directory." & vbNewLine & vbNewLine & "Press File > Select TF2 Directory... to find your directory", MsgBoxStyle.Exclamation)
