@@ -85,15 +85,15 @@ Public Class CreateCrosshair
     End Sub
 
     Private Sub CrosshairScalePreview()
-        Dim Preview As Integer
+        Dim pixels As Integer
         ' The picture is zoomed rather than shrunk inside the 128 px panel. For example, a value
         ' of 8 gives 128 px, which fills the panel. A value of 32 gives 512 px at (-192, -192), so
         ' only the centre quarter shows.
-        Preview = Crosshair_Scale.Value * 16
-        Crosshair.Height = Preview
-        Crosshair.Width = Preview
-        ' Preview is always a multiple of 16, so Preview / 2 is a whole number.
-        Crosshair.Location = New Point(64 - Preview / 2, 64 - Preview / 2)
+        pixels = Crosshair_Scale.Value * 16
+        Crosshair.Height = pixels
+        Crosshair.Width = pixels
+        ' pixels is always a multiple of 16, so pixels / 2 is a whole number.
+        Crosshair.Location = New Point(64 - pixels / 2, 64 - pixels / 2)
     End Sub
 
     Private Sub BT_Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Color.Click
